@@ -376,7 +376,8 @@ Public Class frmMain
             If he.Cancel = False Then
                 If DataGridview1.CurrentRow.Index = index Then
                     'Nur wenn die Zeile noch existiert und noch nicht entfernt wurde!
-                    DataGridview1.Rows.Remove(DataGridview1.CurrentRow)
+                    ' Deleted through the bound row; Mono's grid would drop only its own row and keep the account.
+                    CType(DataGridview1.CurrentRow.DataBoundItem, DataRowView).Delete()
                 End If
             End If
         Catch ex As Exception
@@ -450,6 +451,8 @@ Public Class frmMain
         If _Isinitialized Then
             ' Cleared before Save, so no late events run while the data is being written.
             _DoValidateEvents = False
+            ' Commits a pending grid edit, such as a just-clicked IsToConvert box, so it is saved too.
+            DataGridview1.AcceptChanges()
             ' Runs only if Init completed, so nothing is saved after a failed start.
             _Converter.Save(False)
         End If

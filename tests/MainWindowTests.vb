@@ -1,0 +1,86 @@
+Public Class MainWindowTests
+
+    Private Shared Function StartMainWindow() As frmMain
+        Dim main As New frmMain
+        main.Show()
+        Return main
+    End Function
+
+    Private Shared Function MasterAccountNumbers(ByVal main As frmMain) As Integer()
+        Return main.DataGridview1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells("BankMasterAccountNo").Value)).ToArray
+    End Function
+
+    <Fact>
+    Public Sub FirstStartShowsMessage5AndTheEmptyListAndQuitSavesAndReleasesTheLock()
+        Using data As New TestDataFolder
+            Dim main = StartMainWindow()
+            Assert.Equal({"Es wurde eine neue Datenbank angelegt."}, ixnoviaUniversal.Messenger.ShownTexts)
+            Assert.Equal({"BankMasterAccountNo", "BankAccountNo", "BankZIPCode", "BankAccountName", "IsToConvert", "IsNew"},
+                         main.DataGridview1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name))
+            Assert.Empty(main.DataGridview1.Rows.Cast(Of DataGridViewRow))
+            Assert.True(File.Exists(data.LockFile))
+
+            main.ToolStripButtonQuit.PerformClick()
+            Assert.False(File.Exists(data.LockFile))
+            Assert.True(File.Exists(Path.Combine(data.Folder, "DK10501-6Database.xml")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SwitchedOffAccountAndDeletionAreKeptAfterQuitAndRestart()
+        Using data As New TestDataFolder
+            Dim setup = data.StartConverter()
+            For Each master In {30, 10, 20}
+                setup.DataSet.tabBankAccounts.AddtabBankAccountsRow("50010060", "00000" & master, "Konto " & master, True, False, master)
+            Next
+            setup.Save(False)
+
+            Dim main = StartMainWindow()
+            Assert.Equal({10, 20, 30}, MasterAccountNumbers(main))
+
+            Dim grid = main.DataGridview1
+            grid.CurrentCell = grid.Rows(1).Cells("BankAccountName")
+            ixnoviaUniversal.Messenger.TestAnswer = MsgBoxResult.No
+            main.ToolStripButtonDelete.PerformClick()
+            Assert.Equal({10, 20, 30}, MasterAccountNumbers(main))
+            ixnoviaUniversal.Messenger.TestAnswer = MsgBoxResult.Yes
+            main.ToolStripButtonDelete.PerformClick()
+            Assert.Equal({10, 30}, MasterAccountNumbers(main))
+            Assert.Equal(2, ixnoviaUniversal.Messenger.ShownTexts.Where(Function(t) t = "Soll die ausgewählte Bankverbindung gelöscht werden?").Count)
+
+            ' Unticking "Nach ... übernehmen" on the first row, as a click on the box does, then Quit at once.
+            grid.CurrentCell = grid.Rows(0).Cells("IsToConvert")
+            grid.BeginEdit(False)
+            CType(grid.CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = False
+            grid.NotifyCurrentCellDirty(True)
+            main.ToolStripButtonQuit.PerformClick()
+
+            Dim restarted = data.StartConverter()
+            Assert.Equal({"10 False", "30 True"}, restarted.DataSet.tabBankAccounts.OrderBy(Function(a) a.BankMasterAccountNo).
+                                                      Select(Function(a) a.BankMasterAccountNo & " " & a.IsToConvert))
+            restarted.Save(False)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InfoShowsTheSplashUntilTheUserClosesIt()
+        Using data As New TestDataFolder
+            Dim main = StartMainWindow()
+            Dim shownText As String = Nothing
+            Dim started = Now
+            Dim watch = TestDataFolder.WhenWindowOpens(Function(f) TypeOf f Is GUI.SplashScreen.SplashForm AndAlso (Now - started).TotalSeconds > 2,
+                                                       Sub(f)
+                                                           shownText = f.Controls(0).Text
+                                                           f.Close()
+                                                       End Sub)
+            main.ToolStripButtonInfo.PerformClick()
+            watch.Dispose()
+
+            Assert.NotNull(shownText)
+            Assert.Contains("Datenbankversion: 12.9.1", shownText)
+            Assert.Contains("Datenverzeichnis: " & data.Folder, shownText)
+            main.Close()
+        End Using
+    End Sub
+
+End Class
