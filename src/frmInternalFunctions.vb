@@ -15,7 +15,6 @@ Friend Class frmInternalFunctions
 
         ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
         CenterToScreen()
-        Me.TopLevel = True
 
     End Sub
 

@@ -13,7 +13,6 @@ Friend Class frmInternalTables
 
         ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
         CenterToScreen()
-        Me.TopLevel = True
 
         ' add refrence
         MyConverter = Converter

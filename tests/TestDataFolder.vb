@@ -55,15 +55,16 @@ Friend Class TestDataFolder
                                  "", amount, datum, "Gegenseite", "60050101", "999888", "GENODEF1", "DE00"})
     End Function
 
-    ''' <summary>Runs a Windows Forms timer that acts once on the first open window that matches.</summary>
-    Friend Shared Function WhenWindowOpens(ByVal matches As Func(Of Form, Boolean), ByVal act As Action(Of Form)) As Timer
+    ''' <summary>
+    ''' Runs a Windows Forms timer that hands every visible window to act, as a user would see it,
+    ''' until the test disposes the timer; it also ticks inside modal dialogs.
+    ''' </summary>
+    Friend Shared Function OnEveryWindow(ByVal act As Action(Of Form)) As Timer
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
-                                   Dim found = System.Windows.Forms.Application.OpenForms.Cast(Of Form).FirstOrDefault(matches)
-                                   If found IsNot Nothing Then
-                                       timer.Stop()
-                                       act(found)
-                                   End If
+                                   For Each window In System.Windows.Forms.Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).ToList
+                                       act(window)
+                                   Next
                                End Sub
         timer.Start()
         Return timer
