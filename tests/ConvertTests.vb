@@ -156,4 +156,29 @@ Public Class ConvertTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PeriodDialogOpensWithThePreviousDatesAndStaysOpenOnAnInvalidDate()
+        Using data As New TestDataFolder
+            Dim converter = data.StartConverter()
+            Using dialog As New dlgPeriod(#1/2/2024#, #1/31/2024#, converter)
+                dialog.Show()
+                Assert.Equal({"02.01.2024", "31.01.2024"}, {dialog.TextBoxDateFrom.Text, dialog.TextBoxDateTo.Text})
+
+                dialog.TextBoxDateFrom.Text = "32.01.2024"
+                dialog.OK_Button.PerformClick()
+                dialog.TextBoxDateFrom.Text = "01.01.2024"
+                dialog.TextBoxDateTo.Text = "31.02.2024"
+                dialog.OK_Button.PerformClick()
+                Assert.Equal({"""Datum von"" ist kein gültiges Datum.", """Datum bis"" ist kein gültiges Datum."}, ixnoviaUniversal.Messenger.ShownTexts)
+                Assert.True(dialog.Visible)
+                Assert.Equal(Nothing, dialog.DateFrom)
+
+                dialog.TextBoxDateTo.Text = ""
+                dialog.OK_Button.PerformClick()
+                Assert.Equal(DialogResult.OK, dialog.DialogResult)
+                Assert.Equal({#1/1/2024#, Nothing}, {dialog.DateFrom, dialog.DateTo})
+            End Using
+        End Using
+    End Sub
+
 End Class

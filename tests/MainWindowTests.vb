@@ -68,17 +68,36 @@ Public Class MainWindowTests
             Dim main = StartMainWindow()
             Dim shownText As String = Nothing
             Dim started = Now
-            Dim watch = TestDataFolder.WhenWindowOpens(Function(f) TypeOf f Is GUI.SplashScreen.SplashForm AndAlso (Now - started).TotalSeconds > 2,
-                                                       Sub(f)
-                                                           shownText = f.Controls(0).Text
-                                                           f.Close()
-                                                       End Sub)
+            Dim watch = TestDataFolder.OnEveryWindow(Sub(f)
+                                                         If TypeOf f Is GUI.SplashScreen.SplashForm AndAlso (Now - started).TotalSeconds > 2 Then
+                                                             shownText = f.Controls(0).Text
+                                                             f.Close()
+                                                         End If
+                                                     End Sub)
             main.ToolStripButtonInfo.PerformClick()
             watch.Dispose()
 
             Assert.NotNull(shownText)
             Assert.Contains("Datenbankversion: 12.9.1", shownText)
             Assert.Contains("Datenverzeichnis: " & data.Folder, shownText)
+            main.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HelpAndRemoteSupportTellWhyTheirAddressCannotBeOpened()
+        ' Mono's Process.Start hands no address to the desktop's URL opener, so here both buttons
+        ' take their failure branch.
+        Using data As New TestDataFolder
+            Dim main = StartMainWindow()
+            main.ToolStripButtonHelp.PerformClick()
+            main.ToolStripButtonRemoteSupport.PerformClick()
+
+            Dim shown = ixnoviaUniversal.Messenger.ShownTexts
+            Assert.Equal(3, shown.Count)
+            Assert.StartsWith("Das Benutzerhandbuch kann nicht geöffnet werden." & vbLf & vbLf & "Details:" & vbLf, shown(1))
+            Assert.StartsWith("Die Fernwartung kann nicht gestartet werden." & vbLf & vbLf & "Details:" & vbLf, shown(2))
+            Assert.True(shown(2).Length > 60)
             main.Close()
         End Using
     End Sub
