@@ -17,6 +17,26 @@ Namespace ixnoviaUniversal
             End If
         End Sub
 
+        ''' <summary>
+        ''' The Delete key raises UserDeletingRow for each selected row before it deletes it, as the
+        ''' .NET grid does; Mono's grid would delete without asking.
+        ''' </summary>
+        Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+            If e.KeyCode <> Keys.Delete OrElse Not Me.AllowUserToDeleteRows OrElse Me.IsCurrentCellInEditMode Then
+                Return MyBase.ProcessDataGridViewKey(e)
+            End If
+            For Each row In Me.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList
+                Dim deleting As New DataGridViewRowCancelEventArgs(row)
+                Me.OnUserDeletingRow(deleting)
+                If Not deleting.Cancel Then
+                    Dim boundRow = TryCast(row.DataBoundItem, DataRowView)
+                    If boundRow IsNot Nothing Then boundRow.Delete() Else Me.Rows.Remove(row)
+                    Me.OnUserDeletedRow(New DataGridViewRowEventArgs(row))
+                End If
+            Next
+            Return True
+        End Function
+
         ''' <summary>Ends the current edit and commits it to the bound row.</summary>
         Public Sub AcceptChanges()
             Me.EndEdit()

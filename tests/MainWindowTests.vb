@@ -43,8 +43,12 @@ Public Class MainWindowTests
             ixnoviaUniversal.Messenger.TestAnswer = MsgBoxResult.No
             main.ToolStripButtonDelete.PerformClick()
             Assert.Equal({10, 20, 30}, MasterAccountNumbers(main))
+            ' The Del key on the selected row asks the same question.
             ixnoviaUniversal.Messenger.TestAnswer = MsgBoxResult.Yes
-            main.ToolStripButtonDelete.PerformClick()
+            grid.ClearSelection()
+            grid.Rows(1).Selected = True
+            GetType(DataGridView).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                Invoke(grid, {New KeyEventArgs(Keys.Delete)})
             Assert.Equal({10, 30}, MasterAccountNumbers(main))
             Assert.Equal(2, ixnoviaUniversal.Messenger.ShownTexts.Where(Function(t) t = "Soll die ausgewählte Bankverbindung gelöscht werden?").Count)
 
