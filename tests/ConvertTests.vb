@@ -3,7 +3,7 @@ Public Class ConvertTests
     Private Const Giro As String = "0012345678"
     Private Const Tagesgeld As String = "0098765432"
 
-    Private Shared Function Convert(ByVal converter As Converter, ByVal exportFile As String,
+    Private Shared Function ConvertExport(ByVal converter As Converter, ByVal exportFile As String,
                                     Optional ByVal dateFrom As Date = Nothing, Optional ByVal dateTo As Date = #12/31/9999#) As String()
         converter.Read(exportFile)
         Dim umsatz = Path.Combine(Path.GetDirectoryName(exportFile), "Umsatz.txt")
@@ -89,7 +89,7 @@ Public Class ConvertTests
     Public Sub UnknownOrderTypesGetKey999AreListedOnceAndKeptAfterRestart()
         Using data As New TestDataFolder
             Dim converter = data.StartConverter()
-            Dim lines = Convert(converter, data.WriteExport(
+            Dim lines = ConvertExport(converter, data.WriteExport(
                 TestDataFolder.Booking("Giro", Giro, "02.01.2024", "Automat", "Bargeld Automat", "-50,00"),
                 TestDataFolder.Booking("Giro", Giro, "03.01.2024", "Automat", " bargeld automat ", "-60,00"),
                 TestDataFolder.Booking("Giro", Giro, "04.01.2024", "Zinsen", "zinsen", "1,00")))
@@ -114,12 +114,12 @@ Public Class ConvertTests
                 TestDataFolder.Booking("Giro", Giro, "31.01.2024", "letzter", "Zinsen", "3,00"),
                 TestDataFolder.Booking("Giro", Giro, "01.02.2024", "nachher", "Zinsen", "4,00"))
 
-            Dim lines = Convert(converter, export, #1/2/2024#, #1/31/2024#)
+            Dim lines = ConvertExport(converter, export, #1/2/2024#, #1/31/2024#)
             Assert.Equal({"erster", "letzter"}, lines.Select(Function(l) l.Split("\"c)(5)))
 
             ' Nothing in range: no file is written.
             File.Delete(Path.Combine(data.Folder, "Umsatz.txt"))
-            Assert.Empty(Convert(converter, export, #3/1/2024#, #3/31/2024#))
+            Assert.Empty(ConvertExport(converter, export, #3/1/2024#, #3/31/2024#))
         End Using
     End Sub
 
@@ -133,11 +133,11 @@ Public Class ConvertTests
                 TestDataFolder.Booking("Giro", Giro, "02.01.2024", "Miete", "Zinsen", "1,00"),
                 transfer.Replace("Tagesgeld;50010060;" & Tagesgeld, "Giro;50010060;" & Giro))
 
-            Dim lines = Convert(converter, export)
+            Dim lines = ConvertExport(converter, export)
             Assert.Equal({"0012345678 Miete", "0098765432 Umbuchung"}, lines.Select(Function(l) l.Split("\"c)(1) & " " & l.Split("\"c)(5)))
 
             converter.DataSet.tabBankAccounts.Single(Function(a) a.BankAccountNo = Tagesgeld).IsToConvert = False
-            lines = Convert(converter, export)
+            lines = ConvertExport(converter, export)
             Assert.Equal({"0012345678 Miete", "0012345678 Umbuchung"}, lines.Select(Function(l) l.Split("\"c)(1) & " " & l.Split("\"c)(5)))
         End Using
     End Sub
@@ -148,7 +148,7 @@ Public Class ConvertTests
             Dim converter = data.StartConverter()
             converter.DataSet.tabBankAccounts.AddtabBankAccountsRow("50010060", Giro, "", True, False, 45678)
 
-            Dim result = converter.Read(data.WriteExport(TestDataFolder.Booking("Giro", Giro, "02.01.2024", "Miete", "Zinsen", "1,00")))
+            converter.Read(data.WriteExport(TestDataFolder.Booking("Giro", Giro, "02.01.2024", "Miete", "Zinsen", "1,00")))
             Dim written = converter.Write(Path.Combine(data.Folder, "Umsatz.txt"), Nothing, #12/31/9999#)
 
             Assert.Equal(0, written.NewAccounts)
