@@ -108,13 +108,8 @@ Namespace ixnoviaUniversal
                     _DataSet.ReadXml(_DataBaseFile)
                     _DataSet.AcceptChanges()
                     Dim version = CStr(_DataSet.Tables("tabDataBaseVersion").Rows(0)("Version"))
-                    If version <> _RequiredVersion Then
-                        If Not _Update(_DataBaseFile, version, _RequiredVersion) Then
-                            Throw New DataBaseUpdateException("Version " & version & " statt " & _RequiredVersion)
-                        End If
-                        _DataSet.Clear()
-                        _DataSet.ReadXml(_DataBaseFile)
-                        _DataSet.AcceptChanges()
+                    If version <> _RequiredVersion AndAlso Not _Update(_DataBaseFile, version, _RequiredVersion) Then
+                        Throw New DataBaseUpdateException("Version " & version & " statt " & _RequiredVersion)
                     End If
                 End If
             Catch
