@@ -3,8 +3,7 @@ Public Class InternalAreaTests
     <Fact>
     Public Sub AtSignAsksThePasswordAgainAfterAWrongOneAndTheRightOneOpensTheInternalFunctions()
         Using data As New TestDataFolder
-            Dim main As New frmMain
-            main.Show()
+            Dim main = TestDataFolder.StartMainWindow()
 
             Dim attempts As New Queue(Of String)({"falsch", "leguan))"})
             Dim internalTitle As String = Nothing

@@ -1,11 +1,5 @@
 Public Class MainWindowTests
 
-    Private Shared Function StartMainWindow() As frmMain
-        Dim main As New frmMain
-        main.Show()
-        Return main
-    End Function
-
     Private Shared Function MasterAccountNumbers(ByVal main As frmMain) As Integer()
         Return main.DataGridview1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells("BankMasterAccountNo").Value)).ToArray
     End Function
@@ -13,7 +7,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub FirstStartShowsMessage5AndTheEmptyListAndQuitSavesAndReleasesTheLock()
         Using data As New TestDataFolder
-            Dim main = StartMainWindow()
+            Dim main = TestDataFolder.StartMainWindow()
             Assert.Equal({"Es wurde eine neue Datenbank angelegt."}, ixnoviaUniversal.Messenger.ShownTexts)
             Assert.Equal({"BankMasterAccountNo", "BankAccountNo", "BankZIPCode", "BankAccountName", "IsToConvert", "IsNew"},
                          main.DataGridview1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name))
@@ -35,7 +29,7 @@ Public Class MainWindowTests
             Next
             setup.Save(False)
 
-            Dim main = StartMainWindow()
+            Dim main = TestDataFolder.StartMainWindow()
             Assert.Equal({10, 20, 30}, MasterAccountNumbers(main))
 
             Dim grid = main.DataGridview1
@@ -69,7 +63,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub InfoShowsTheSplashUntilTheUserClosesIt()
         Using data As New TestDataFolder
-            Dim main = StartMainWindow()
+            Dim main = TestDataFolder.StartMainWindow()
             Dim shownText As String = Nothing
             Dim started = Now
             Dim watch = TestDataFolder.OnEveryWindow(Sub(f)
@@ -93,7 +87,7 @@ Public Class MainWindowTests
         ' Mono's Process.Start hands no address to the desktop's URL opener, so here both buttons
         ' take their failure branch.
         Using data As New TestDataFolder
-            Dim main = StartMainWindow()
+            Dim main = TestDataFolder.StartMainWindow()
             main.ToolStripButtonHelp.PerformClick()
             main.ToolStripButtonRemoteSupport.PerformClick()
 

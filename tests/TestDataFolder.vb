@@ -33,6 +33,13 @@ Friend Class TestDataFolder
         Return converter
     End Function
 
+    ''' <summary>Opens the main window as the program's start does: its Load runs Converter.Init.</summary>
+    Friend Shared Function StartMainWindow() As frmMain
+        Dim main As New frmMain
+        main.Show()
+        Return main
+    End Function
+
     Friend ReadOnly Property LockFile As String
         Get
             Return Path.Combine(Folder, "DK10501-6.xml")
