@@ -314,6 +314,7 @@ Public Class frmMain
             Else
                 ok = False
             End If
+            frmP.Dispose()
 
         End If
 

@@ -39,6 +39,40 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
+    Public Sub ConvertButtonLeadsThroughTheFileAndPeriodDialogsAndClosesThemAfterUse()
+        Using data As New TestDataFolder
+            Dim export = data.WriteExport(TestDataFolder.Booking("Giro", Giro, "02.01.2024", "Miete", "Zinsen", "-500,00"),
+                                          TestDataFolder.Booking("Giro", Giro, "02.03.2024", "Miete", "Zinsen", "-500,00"))
+            Dim main = TestDataFolder.StartMainWindow()
+            Dim period As dlgPeriod = Nothing
+            Dim watch = TestDataFolder.OnEveryWindow(
+                Sub(f)
+                    If f.GetType.Name = "DialogForm" Then
+                        f.Controls.OfType(Of ComboBox).Single(Function(c) c.Text = "").Text = export
+                        f.Controls.OfType(Of Button).Single(Function(b) b.Text = "Open").PerformClick()
+                    ElseIf TypeOf f Is dlgPeriod Then
+                        ' First an invalid date (message 10), then the corrected range.
+                        CType(f, dlgPeriod).TextBoxDateFrom.Text = If(period Is Nothing, "32.01.2024", "01.01.2024")
+                        CType(f, dlgPeriod).TextBoxDateTo.Text = "31.01.2024"
+                        period = CType(f, dlgPeriod)
+                        period.OK_Button.PerformClick()
+                    End If
+                End Sub)
+            main.ToolStripButtonConvert.PerformClick()
+            watch.Dispose()
+
+            Dim umsatz = Path.Combine(data.Folder, "Umsatz.txt")
+            Assert.Single(File.ReadAllLines(umsatz))
+            Assert.Equal({"""Datum von"" ist kein gültiges Datum.",
+                          "Es wurden 1 Zeilen in die Datei" & vbLf & data.Folder & "\Umsatz.txt" & vbLf & "geschrieben." & vbLf & vbLf &
+                          "Es wurden 1 neue Bankverbindungen angelegt. Bitte prüfen Sie diese in der Liste."},
+                         ixnoviaUniversal.Messenger.ShownTexts.Skip(2))
+            Assert.True(period.IsDisposed)
+            main.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HeaderMustBeOneOfTheTwoAcceptedLines()
         Using data As New TestDataFolder
             Dim converter = data.StartConverter()
