@@ -25,6 +25,15 @@ Namespace GUI.WinControls.GetPasswordDialog
             Me.CancelButton = cancelButton
         End Sub
 
+        ' Each showing starts with an empty box that has the focus.
+        Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
+            If Me.Visible Then
+                _PasswordBox.Clear()
+                Me.ActiveControl = _PasswordBox
+            End If
+            MyBase.OnVisibleChanged(e)
+        End Sub
+
         Public ReadOnly Property Password As String
             Get
                 Return _PasswordBox.Text
