@@ -82,20 +82,50 @@ Public Class MainWindowTests
         End Using
     End Sub
 
+    ''' <summary>Waits up to ten seconds until the openers have written the expected lines to their log.</summary>
+    Private Shared Function OpenerLog(ByVal logFile As String, ByVal expectedLines As Integer) As String()
+        Dim lines As String() = {}
+        For attempt = 1 To 50
+            If File.Exists(logFile) Then lines = File.ReadAllLines(logFile)
+            If lines.Length >= expectedLines Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Return lines
+    End Function
+
     <Fact>
-    Public Sub HelpAndRemoteSupportTellWhyTheirAddressCannotBeOpened()
-        ' Mono's Process.Start hands no address to the desktop's URL opener, so here both buttons
-        ' take their failure branch.
+    Public Sub HelpAndRemoteSupportHandTheirAddressOnOrTellWhyTheyCannot()
+        ' Debian's Mono 6.8 hands no address to the desktop's URL opener; it runs a program named
+        ' like the address from PATH instead, so a stand-in opener stands in such a folder.
         Using data As New TestDataFolder
+            Dim openers = Path.Combine(data.Folder, "openers")
+            Dim logFile = Path.Combine(data.Folder, "opened.log")
+            For Each opener In {"https:/manuals.example/DK10501-6", "https:/get.teamviewer.com/vendor"}
+                Dim script = Path.Combine(openers, opener)
+                Directory.CreateDirectory(Path.GetDirectoryName(script))
+                File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo " & opener & " >> '" & logFile & "'" & vbLf)
+                Process.Start(New ProcessStartInfo("chmod", "+x '" & script & "'") With {.UseShellExecute = False}).WaitForExit()
+            Next
+            Dim oldPath = Environment.GetEnvironmentVariable("PATH")
             Dim main = TestDataFolder.StartMainWindow()
+            Try
+                Environment.SetEnvironmentVariable("PATH", openers & ":" & oldPath)
+                main.ToolStripButtonHelp.PerformClick()
+                Assert.Equal({"https:/manuals.example/DK10501-6"}, OpenerLog(logFile, 1))
+                main.ToolStripButtonRemoteSupport.PerformClick()
+                Assert.Equal({"https:/manuals.example/DK10501-6", "https:/get.teamviewer.com/vendor"}, OpenerLog(logFile, 2))
+                Assert.Equal(1, ixnoviaUniversal.Messenger.ShownTexts.Count)
+            Finally
+                Environment.SetEnvironmentVariable("PATH", oldPath)
+            End Try
+
             main.ToolStripButtonHelp.PerformClick()
             main.ToolStripButtonRemoteSupport.PerformClick()
-
             Dim shown = ixnoviaUniversal.Messenger.ShownTexts
             Assert.Equal(3, shown.Count)
             Assert.StartsWith("Das Benutzerhandbuch kann nicht geöffnet werden." & vbLf & vbLf & "Details:" & vbLf, shown(1))
             Assert.StartsWith("Die Fernwartung kann nicht gestartet werden." & vbLf & vbLf & "Details:" & vbLf, shown(2))
-            Assert.True(shown(2).Length > 60)
+            Assert.True(shown(1).Length > 60 AndAlso shown(2).Length > 60)
             main.Close()
         End Using
     End Sub
