@@ -52,9 +52,10 @@ Public Class ConvertTests
                         f.Controls.OfType(Of Button).Single(Function(b) b.Text = "Open").PerformClick()
                     ElseIf TypeOf f Is dlgPeriod Then
                         ' First an invalid date (message 10), then the corrected range.
-                        CType(f, dlgPeriod).TextBoxDateFrom.Text = If(period Is Nothing, "32.01.2024", "01.01.2024")
-                        CType(f, dlgPeriod).TextBoxDateTo.Text = "31.01.2024"
-                        period = CType(f, dlgPeriod)
+                        Dim dialog = CType(f, dlgPeriod)
+                        dialog.TextBoxDateFrom.Text = If(period Is Nothing, "32.01.2024", "01.01.2024")
+                        dialog.TextBoxDateTo.Text = "31.01.2024"
+                        period = dialog
                         period.OK_Button.PerformClick()
                     End If
                 End Sub)
