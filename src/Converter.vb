@@ -64,7 +64,9 @@ Friend Class Converter
     Private _DataSet As dtsDataBase = Nothing
     Private _Messenger As Messenger = Nothing
 
-    Private _ImperatorPassword As String = "leguan))"
+    ' Only a salted PBKDF2 hash of the password is kept, so the program does not reveal it.
+    Private _ImperatorPasswordSalt As String = "5WbyHXvJGlJI0UuEJ2FJ4A=="
+    Private _ImperatorPasswordHash As String = "S0SuhHETIhNAi8S1IWxwcXsa2Q1dUICuYOuMj91dHrU="
 
     Private _Isinitialized As Boolean = False
 
@@ -238,11 +240,11 @@ Friend Class Converter
         End Get
     End Property
 
-    Friend ReadOnly Property ImperatorPassword As String
-        Get
-            Return Me._ImperatorPassword
-        End Get
-    End Property
+    Friend Function IsImperatorPassword(ByVal password As String) As Boolean
+        Using kdf As New System.Security.Cryptography.Rfc2898DeriveBytes(password, Convert.FromBase64String(Me._ImperatorPasswordSalt), 100000)
+            Return Convert.ToBase64String(kdf.GetBytes(32)) = Me._ImperatorPasswordHash
+        End Using
+    End Function
 
     Friend ReadOnly Property IxnoviaColor As System.Drawing.Color
         Get
@@ -538,6 +540,7 @@ Friend Class Converter
     Friend Function Read(ByVal importFile As String) As Integer
         Dim reader As StreamReader = Nothing
         Dim importLine As Integer = 0
+        Dim linesRead As Integer = 0
 
         Dim unkwonAuftragsart As New List(Of String)
 
@@ -640,10 +643,10 @@ Friend Class Converter
                         'Kategorie ist nicht zu übernehmen
                         'Kundenreferenz / Schecknummer = nicht übernehmen
                         .Datum = elements(11)
-                        ' CDate parses with the current culture. A value it cannot parse aborts
-                        ' the import with the line number. Datum_Intern is what the date range in
-                        ' Write filters on.
-                        .Datum_Intern = CDate(.Datum)
+                        ' Parsed as a German date, whatever the current culture. A value it cannot
+                        ' parse aborts the import with the line number. Datum_Intern is what the
+                        ' date range in Write filters on.
+                        .Datum_Intern = Date.Parse(.Datum, Globalization.CultureInfo.GetCultureInfo("de-DE"))
                         .ZahlungsPflichtigerEmpfaenger = elements(12)
                         .ZPZE_BankleitZahl = elements(13)
                         .ZPZE_KontoNr = elements(14)
@@ -672,6 +675,7 @@ Friend Class Converter
             ' importLine is 1 only when the header was read and nothing followed it. A file with
             ' no line at all fails the header check instead.
             Dim isEmptyFile As Boolean = (importLine = 1)
+            linesRead = importLine
 
             ' Reset before the checks below so that the empty-file error and a failure while
             ' showing the message are rethrown in the Catch without a line prefix.
@@ -708,7 +712,7 @@ Friend Class Converter
 
         End Try
 
-        Return importLine
+        Return linesRead
 
     End Function
 

@@ -38,15 +38,15 @@ Friend Class dlgPeriod
         Dim Valid As Boolean = True
 
         If TextBoxDateFrom.Text.Trim.Length > 0 Then
-            ' TryParse reads the current culture, not the dd.MM.yyyy format.
-            If Not Date.TryParse(TextBoxDateFrom.Text.Trim, MyDateFrom) Then
+            ' Read as a German date such as 31.12.2024, whatever the current culture.
+            If Not Date.TryParse(TextBoxDateFrom.Text.Trim, Globalization.CultureInfo.GetCultureInfo("de-DE"), Globalization.DateTimeStyles.None, MyDateFrom) Then
                 Valid = False
                 MyConverter.Messenger.Message(10).Show()
             End If
         End If
         ' AndAlso skips the second parse after a failure, so only one message shows.
         If Valid AndAlso TextBoxDateTo.Text.Trim.Length > 0 Then
-            If Not Date.TryParse(TextBoxDateTo.Text.Trim, MyDateTo) Then
+            If Not Date.TryParse(TextBoxDateTo.Text.Trim, Globalization.CultureInfo.GetCultureInfo("de-DE"), Globalization.DateTimeStyles.None, MyDateTo) Then
                 Valid = False
                 MyConverter.Messenger.Message(11).Show()
             End If

@@ -321,19 +321,20 @@ Friend Class frmInternalFunctions
 
         For Each row As dtsDataBase.tabBankAccountsRow In _Converter.DataSet.tabBankAccounts
 
-            ' The length is taken after trimming, so trailing blanks are not counted as digits.
+            ' The number is trimmed, so leading and trailing blanks are not counted as digits.
             If row.BankAccountNo.Trim.Length >= 5 Then
                 ' Example: "0012345678" has length 10, Substring(5, 5) gives "45678", stored as
                 ' 45678; "0012300345" gives "00345", stored as 345 because leading zeros are lost.
                 ' Any non-digit in the five characters makes Convert.ToInt32 throw and stops the
                 ' loop.
-                row.BankMasterAccountNo = Convert.ToInt32(row.BankAccountNo.Substring(row.BankAccountNo.Trim.Length - 5, 5))
+                row.BankMasterAccountNo = Convert.ToInt32(row.BankAccountNo.Trim.Substring(row.BankAccountNo.Trim.Length - 5, 5))
                 ' Commits only this row, so the derived number is not reported as a pending
                 ' change.
                 row.AcceptChanges()
             Else
                 ' Shorter numbers are converted whole: "123" becomes 123.
                 row.BankMasterAccountNo = Convert.ToInt32(row.BankAccountNo)
+                row.AcceptChanges()
             End If
 
         Next

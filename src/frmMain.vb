@@ -30,7 +30,7 @@ Public Class frmMain
 
     'erweitertes IBAN Format
     Private _IBANRegex As Regex = New Regex(
-    "[A-Z]{2}\d{2} (?:\d{4} ){3}\d{4}(?: \d{2}$)?",
+    "[A-Z]{2}\d{2}\ (?:\d{4}\ ){3}\d{4}(?:\ \d{2}$)?",
     RegexOptions.IgnoreCase Or
     RegexOptions.Compiled Or
     RegexOptions.IgnorePatternWhitespace)
@@ -307,9 +307,9 @@ Public Class frmMain
                 _DateFrom = frmP.DateFrom
                 _DateTo = frmP.DateTo
                 If _DateTo = _ZeroDate Then
-                    ' The literal is parsed with the current culture, which must accept
-                    ' day.month.year order.
-                    _DateTo = Convert.ToDateTime("31.12.9999")
+                    ' The literal is a German date and is parsed as one, whatever the current
+                    ' culture.
+                    _DateTo = Convert.ToDateTime("31.12.9999", Globalization.CultureInfo.GetCultureInfo("de-DE"))
                 End If
             Else
                 ok = False
@@ -429,7 +429,7 @@ Public Class frmMain
                 askAgain = False
                 frm.ShowDialog()
                 If frm.DialogResult = Windows.Forms.DialogResult.OK Then
-                    If frm.Password <> _Converter.ImperatorPassword Then
+                    If Not _Converter.IsImperatorPassword(frm.Password) Then
                         'Messageausgabe dass Passwort ungültig
                         _Messenger.Message(6).Show()
                         askAgain = True

@@ -43,8 +43,14 @@ Public Class ConvertTests
         Using data As New TestDataFolder
             Dim export = data.WriteExport(TestDataFolder.Booking("Giro", Giro, "02.01.2024", "Miete", "Zinsen", "-500,00"),
                                           TestDataFolder.Booking("Giro", Giro, "02.03.2024", "Miete", "Zinsen", "-500,00"))
+            ' The file dialog opens in the folder of an earlier import, not in Mono's last folder,
+            ' which a previous run may have deleted.
+            Dim earlier = data.StartConverter()
+            earlier.GeneralSettingsRow.LastImportPath = data.Folder
+            earlier.Save(False)
             Dim main = TestDataFolder.StartMainWindow()
             Dim period As dlgPeriod = Nothing
+            Dim dateTo = "31.01.2024"
             Dim watch = TestDataFolder.OnEveryWindow(
                 Sub(f)
                     If f.GetType.Name = "DialogForm" Then
@@ -54,21 +60,26 @@ Public Class ConvertTests
                         ' First an invalid date (message 10), then the corrected range.
                         Dim dialog = CType(f, dlgPeriod)
                         dialog.TextBoxDateFrom.Text = If(period Is Nothing, "32.01.2024", "01.01.2024")
-                        dialog.TextBoxDateTo.Text = "31.01.2024"
+                        dialog.TextBoxDateTo.Text = dateTo
                         period = dialog
                         period.OK_Button.PerformClick()
                     End If
                 End Sub)
             main.ToolStripButtonConvert.PerformClick()
-            watch.Dispose()
 
             Dim umsatz = Path.Combine(data.Folder, "Umsatz.txt")
             Assert.Single(File.ReadAllLines(umsatz))
             Assert.Equal({"""Datum von"" ist kein gültiges Datum.",
                           "Es wurden 1 Zeilen in die Datei" & vbLf & data.Folder & "\Umsatz.txt" & vbLf & "geschrieben." & vbLf & vbLf &
                           "Es wurden 1 neue Bankverbindungen angelegt. Bitte prüfen Sie diese in der Liste."},
-                         ixnoviaUniversal.Messenger.ShownTexts.Skip(2))
+                         ixnoviaUniversal.Messenger.ShownTexts.Skip(1))
             Assert.True(period.IsDisposed)
+
+            ' An empty "Datum bis" runs to 31.12.9999, under a month-first culture too.
+            dateTo = ""
+            TestDataFolder.InMonthFirstCulture(Sub() main.ToolStripButtonConvert.PerformClick())
+            watch.Dispose()
+            Assert.Equal(2, File.ReadAllLines(umsatz).Length)
             main.Close()
         End Using
     End Sub
@@ -152,6 +163,10 @@ Public Class ConvertTests
             Dim lines = ConvertExport(converter, export, #1/2/2024#, #1/31/2024#)
             Assert.Equal({"erster", "letzter"}, lines.Select(Function(l) l.Split("\"c)(5)))
 
+            ' The bank's dates are read as day.month.year under a month-first culture too.
+            TestDataFolder.InMonthFirstCulture(Sub() lines = ConvertExport(converter, export, #1/2/2024#, #1/31/2024#))
+            Assert.Equal({"erster", "letzter"}, lines.Select(Function(l) l.Split("\"c)(5)))
+
             ' Nothing in range: no file is written.
             File.Delete(Path.Combine(data.Folder, "Umsatz.txt"))
             Assert.Empty(ConvertExport(converter, export, #3/1/2024#, #3/31/2024#))
@@ -213,6 +228,16 @@ Public Class ConvertTests
                 Assert.Equal(DialogResult.OK, dialog.DialogResult)
                 Assert.Equal({#1/1/2024#, Nothing}, {dialog.DateFrom, dialog.DateTo})
             End Using
+
+            ' Under a month-first culture the prefilled dates are still read as day.month.year.
+            TestDataFolder.InMonthFirstCulture(
+                Sub()
+                    Using dialog As New dlgPeriod(#1/2/2024#, #1/31/2024#, converter)
+                        dialog.Show()
+                        dialog.OK_Button.PerformClick()
+                        Assert.Equal({#1/2/2024#, #1/31/2024#}, {dialog.DateFrom, dialog.DateTo})
+                    End Using
+                End Sub)
         End Using
     End Sub
 

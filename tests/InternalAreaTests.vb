@@ -26,6 +26,11 @@ Public Class InternalAreaTests
             Assert.Equal("Interne Funktionen", internalTitle)
             Assert.Equal({"Es wurde eine neue Datenbank angelegt.", "Das Passwort ist ungültig."}, ixnoviaUniversal.Messenger.ShownTexts)
             main.Close()
+
+            ' The program file does not hold the password as text.
+            Dim asBytes = Text.Encoding.GetEncoding(28591)
+            Assert.DoesNotContain(asBytes.GetString(Text.Encoding.Unicode.GetBytes("leguan))")),
+                                  asBytes.GetString(File.ReadAllBytes(GetType(Converter).Assembly.Location)))
         End Using
     End Sub
 

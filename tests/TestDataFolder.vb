@@ -62,6 +62,17 @@ Friend Class TestDataFolder
                                  "", amount, datum, "Gegenseite", "60050101", "999888", "GENODEF1", "DE00"})
     End Function
 
+    ''' <summary>Runs act under a month-first culture, as on a machine set to US English.</summary>
+    Friend Shared Sub InMonthFirstCulture(ByVal act As Action)
+        Dim previous = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("en-US")
+        Try
+            act()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = previous
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Runs a Windows Forms timer that hands every visible window to act, as a user would see it,
     ''' until the test disposes the timer; it also ticks inside modal dialogs.
