@@ -19,10 +19,8 @@ Friend Class frmInternalTables
         MyDataSet = MyConverter.DataSet
 
         Dim TableNames As New List(Of String)
-        Dim TableCount As Integer = -1
 
         For Each Table As DataTable In MyDataSet.Tables
-            TableCount += 1
             TableNames.Add(Table.TableName)
         Next
 
@@ -44,12 +42,10 @@ Friend Class frmInternalTables
         Me.TopLevel = True
 
         Dim TableNames As New List(Of String)
-        Dim TableCount As Integer = -1
 
         MyDataSet = DataSet
 
         For Each Table As DataTable In MyDataSet.Tables
-            TableCount += 1
             TableNames.Add(Table.TableName)
         Next
 
