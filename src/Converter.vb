@@ -690,7 +690,7 @@ Friend Class Converter
 
 
             If unkwonAuftragsart.Count > 0 Then
-                unkwonAuftragsart = unkwonAuftragsart.Select(Function(s) s).Distinct.ToList()
+                unkwonAuftragsart = unkwonAuftragsart.Distinct.ToList()
                 Me._Messenger.Message(17).Show(String.Join(vbCrLf, unkwonAuftragsart))
             End If
 
@@ -751,7 +751,7 @@ Friend Class Converter
         Dim binaerHashValue() As Byte
 
         With drVRNetWorld
-            hashString.Append(.Valuta.ToString)
+            hashString.Append(.Valuta)
             hashString.Append("")
             hashString.Append(.Verwendungszweck.Trim)
             hashString.Append("")
@@ -761,7 +761,7 @@ Friend Class Converter
             hashString.Append("")
             hashString.Append(.Betrag)
             hashString.Append("")
-            hashString.Append(.Datum.ToString)
+            hashString.Append(.Datum)
             hashString.Append("")
             hashString.Append(.ZahlungsPflichtigerEmpfaenger)
             hashString.Append("")
@@ -1072,8 +1072,7 @@ Friend Class Converter
         Next
 
 
-        returnvalue = (From t In returnvalue
-                       Select t).Distinct().ToList()
+        returnvalue = returnvalue.Distinct().ToList()
 
         Return returnvalue
     End Function
